@@ -31,9 +31,9 @@ Partial Class frmMain
     Me.lblNetVersionValue = New System.Windows.Forms.Label()
     Me.lblDownload = New System.Windows.Forms.Label()
     Me.lblDownloadWebinstallerLink = New System.Windows.Forms.Label()
-    Me.lblDownloadOflineInstallerLink = New System.Windows.Forms.Label()
+    Me.lblDownloadOfflineInstallerLink = New System.Windows.Forms.Label()
     Me.lblDownloadWebinstallerIcon = New System.Windows.Forms.Label()
-    Me.lblDownloadOflineInstallerIcon = New System.Windows.Forms.Label()
+    Me.lblDownloadOfflineInstallerIcon = New System.Windows.Forms.Label()
     Me.staStatus = New System.Windows.Forms.StatusStrip()
     Me.Company = New System.Windows.Forms.ToolStripStatusLabel()
     Me.URL = New System.Windows.Forms.ToolStripStatusLabel()
@@ -139,17 +139,17 @@ Partial Class frmMain
     Me.lblDownloadWebinstallerLink.TabIndex = 9
     Me.lblDownloadWebinstallerLink.Text = ".NET Framework 4.8.1 web installer"
     '
-    'lblDownloadOflineInstallerLink
+    'lblDownloadOfflineInstallerLink
     '
-    Me.lblDownloadOflineInstallerLink.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-    Me.lblDownloadOflineInstallerLink.AutoSize = True
-    Me.lblDownloadOflineInstallerLink.Cursor = System.Windows.Forms.Cursors.Hand
-    Me.lblDownloadOflineInstallerLink.ForeColor = System.Drawing.Color.Green
-    Me.lblDownloadOflineInstallerLink.Location = New System.Drawing.Point(317, 529)
-    Me.lblDownloadOflineInstallerLink.Name = "lblDownloadOflineInstallerLink"
-    Me.lblDownloadOflineInstallerLink.Size = New System.Drawing.Size(183, 13)
-    Me.lblDownloadOflineInstallerLink.TabIndex = 11
-    Me.lblDownloadOflineInstallerLink.Text = ".NET Framework 4.8.1 offline installer"
+    Me.lblDownloadOfflineInstallerLink.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+    Me.lblDownloadOfflineInstallerLink.AutoSize = True
+    Me.lblDownloadOfflineInstallerLink.Cursor = System.Windows.Forms.Cursors.Hand
+    Me.lblDownloadOfflineInstallerLink.ForeColor = System.Drawing.Color.Green
+    Me.lblDownloadOfflineInstallerLink.Location = New System.Drawing.Point(317, 529)
+    Me.lblDownloadOfflineInstallerLink.Name = "lblDownloadOfflineInstallerLink"
+    Me.lblDownloadOfflineInstallerLink.Size = New System.Drawing.Size(183, 13)
+    Me.lblDownloadOfflineInstallerLink.TabIndex = 11
+    Me.lblDownloadOfflineInstallerLink.Text = ".NET Framework 4.8.1 offline installer"
     '
     'lblDownloadWebinstallerIcon
     '
@@ -160,14 +160,14 @@ Partial Class frmMain
     Me.lblDownloadWebinstallerIcon.Size = New System.Drawing.Size(16, 16)
     Me.lblDownloadWebinstallerIcon.TabIndex = 8
     '
-    'lblDownloadOflineInstallerIcon
+    'lblDownloadOfflineInstallerIcon
     '
-    Me.lblDownloadOflineInstallerIcon.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-    Me.lblDownloadOflineInstallerIcon.Image = CType(resources.GetObject("lblDownloadOflineInstallerIcon.Image"), System.Drawing.Image)
-    Me.lblDownloadOflineInstallerIcon.Location = New System.Drawing.Point(294, 527)
-    Me.lblDownloadOflineInstallerIcon.Name = "lblDownloadOflineInstallerIcon"
-    Me.lblDownloadOflineInstallerIcon.Size = New System.Drawing.Size(16, 16)
-    Me.lblDownloadOflineInstallerIcon.TabIndex = 10
+    Me.lblDownloadOfflineInstallerIcon.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+    Me.lblDownloadOfflineInstallerIcon.Image = CType(resources.GetObject("lblDownloadOfflineInstallerIcon.Image"), System.Drawing.Image)
+    Me.lblDownloadOfflineInstallerIcon.Location = New System.Drawing.Point(294, 527)
+    Me.lblDownloadOfflineInstallerIcon.Name = "lblDownloadOfflineInstallerIcon"
+    Me.lblDownloadOfflineInstallerIcon.Size = New System.Drawing.Size(16, 16)
+    Me.lblDownloadOfflineInstallerIcon.TabIndex = 10
     '
     'staStatus
     '
@@ -260,9 +260,9 @@ Partial Class frmMain
     Me.ClientSize = New System.Drawing.Size(804, 581)
     Me.Controls.Add(Me.dgvCertificate)
     Me.Controls.Add(Me.staStatus)
-    Me.Controls.Add(Me.lblDownloadOflineInstallerIcon)
+    Me.Controls.Add(Me.lblDownloadOfflineInstallerIcon)
     Me.Controls.Add(Me.lblDownloadWebinstallerIcon)
-    Me.Controls.Add(Me.lblDownloadOflineInstallerLink)
+    Me.Controls.Add(Me.lblDownloadOfflineInstallerLink)
     Me.Controls.Add(Me.lblDownloadWebinstallerLink)
     Me.Controls.Add(Me.lblDownload)
     Me.Controls.Add(Me.lblNetVersionValue)
@@ -292,9 +292,9 @@ Partial Class frmMain
   Friend WithEvents lblNetVersionValue As System.Windows.Forms.Label
   Friend WithEvents lblDownload As System.Windows.Forms.Label
   Friend WithEvents lblDownloadWebinstallerLink As System.Windows.Forms.Label
-  Friend WithEvents lblDownloadOflineInstallerLink As System.Windows.Forms.Label
+  Friend WithEvents lblDownloadOfflineInstallerLink As System.Windows.Forms.Label
   Friend WithEvents lblDownloadWebinstallerIcon As System.Windows.Forms.Label
-  Friend WithEvents lblDownloadOflineInstallerIcon As System.Windows.Forms.Label
+  Friend WithEvents lblDownloadOfflineInstallerIcon As System.Windows.Forms.Label
   Friend WithEvents staStatus As System.Windows.Forms.StatusStrip
   Friend WithEvents Company As System.Windows.Forms.ToolStripStatusLabel
   Friend WithEvents URL As System.Windows.Forms.ToolStripStatusLabel

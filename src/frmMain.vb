@@ -20,21 +20,21 @@ Public Class frmMain
     FillGrid()
   End Sub ' frmMain_Shown
 
-  Private Sub lblDownloadOffline_Click(sender As Object, e As EventArgs) Handles lblDownloadOflineInstallerLink.Click
+  Private Sub lblDownloadOffline_Click(sender As Object, e As EventArgs) Handles lblDownloadOfflineInstallerLink.Click
     Dim sInfoFileLocation As String
     sInfoFileLocation = "https://go.microsoft.com/fwlink/?linkid=2203305"
     ' On .NET Framework, Process.Start with a URL opens it in the default browser.
     System.Diagnostics.Process.Start(sInfoFileLocation)
   End Sub ' lblDownloadOffline_Click
 
-  Private Sub lblDownloadOffline_MouseEnter(sender As Object, e As EventArgs) Handles lblDownloadOflineInstallerLink.MouseEnter
+  Private Sub lblDownloadOffline_MouseEnter(sender As Object, e As EventArgs) Handles lblDownloadOfflineInstallerLink.MouseEnter
     ' Replaces the whole style with Underline only, so these labels should not rely on other
     ' styles such as Bold. MouseLeave sets the style back to Regular.
-    lblDownloadOflineInstallerLink.Font = New Font(lblDownloadOflineInstallerLink.Font.Name, lblDownloadOflineInstallerLink.Font.Size, FontStyle.Underline)
+    lblDownloadOfflineInstallerLink.Font = New Font(lblDownloadOfflineInstallerLink.Font.Name, lblDownloadOfflineInstallerLink.Font.Size, FontStyle.Underline)
   End Sub ' lblDownloadOffline_MouseEnter
 
-  Private Sub lblDownloadOffline_MouseLeave(sender As Object, e As EventArgs) Handles lblDownloadOflineInstallerLink.MouseLeave
-    lblDownloadOflineInstallerLink.Font = New Font(lblDownloadOflineInstallerLink.Font.Name, lblDownloadOflineInstallerLink.Font.Size, FontStyle.Regular)
+  Private Sub lblDownloadOffline_MouseLeave(sender As Object, e As EventArgs) Handles lblDownloadOfflineInstallerLink.MouseLeave
+    lblDownloadOfflineInstallerLink.Font = New Font(lblDownloadOfflineInstallerLink.Font.Name, lblDownloadOfflineInstallerLink.Font.Size, FontStyle.Regular)
   End Sub ' lblDownloadOffline_MouseLeave
 
   Private Sub lblDownloadWeb_Click(sender As Object, e As EventArgs) Handles lblDownloadWebinstallerLink.Click

@@ -53,7 +53,7 @@ Public Class FrmMainTests
   <Fact>
   Public Sub DownloadLinksUnderlineWhileTheMouseIsOverThem()
     Using form As frmMain = ShowForm()
-      For Each link As Label In {form.lblDownloadWebinstallerLink, form.lblDownloadOflineInstallerLink}
+      For Each link As Label In {form.lblDownloadWebinstallerLink, form.lblDownloadOfflineInstallerLink}
         RaiseMouse(link, "OnMouseEnter")
         Assert.Equal(FontStyle.Underline, link.Font.Style)
         RaiseMouse(link, "OnMouseLeave")
@@ -81,7 +81,7 @@ Public Class FrmMainTests
       Assert.Contains("Release", form.lblNetInfo.Text)
       Assert.Equal(New Size(260, 140), form.lblNetImage.Image.Size)
       Assert.NotNull(form.lblDownloadWebinstallerIcon.Image)
-      Assert.NotNull(form.lblDownloadOflineInstallerIcon.Image)
+      Assert.NotNull(form.lblDownloadOfflineInstallerIcon.Image)
       Assert.Equal(16, form.Icon.Width)
     End Using
   End Sub
