@@ -38,12 +38,12 @@ Partial Class frmMain
     Me.Company = New System.Windows.Forms.ToolStripStatusLabel()
     Me.URL = New System.Windows.Forms.ToolStripStatusLabel()
     Me.Info = New System.Windows.Forms.ToolStripStatusLabel()
-    Me.dgvCertificate = New System.Windows.Forms.DataGridView()
+    Me.dgvReleases = New System.Windows.Forms.DataGridView()
     Me.Release = New System.Windows.Forms.DataGridViewTextBoxColumn()
     Me.Versie = New System.Windows.Forms.DataGridViewTextBoxColumn()
     Me.GeinstalleerdVia = New System.Windows.Forms.DataGridViewTextBoxColumn()
     Me.staStatus.SuspendLayout()
-    CType(Me.dgvCertificate, System.ComponentModel.ISupportInitialize).BeginInit()
+    CType(Me.dgvReleases, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.SuspendLayout()
     '
     'lblNetImage
@@ -207,30 +207,30 @@ Partial Class frmMain
     Me.Info.Text = "Versie 4.8.0.2401 (03-08-2024)"
     Me.Info.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     '
-    'dgvCertificate
+    'dgvReleases
     '
-    Me.dgvCertificate.AllowUserToAddRows = False
-    Me.dgvCertificate.AllowUserToDeleteRows = False
-    Me.dgvCertificate.AllowUserToResizeColumns = False
-    Me.dgvCertificate.AllowUserToResizeRows = False
-    Me.dgvCertificate.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+    Me.dgvReleases.AllowUserToAddRows = False
+    Me.dgvReleases.AllowUserToDeleteRows = False
+    Me.dgvReleases.AllowUserToResizeColumns = False
+    Me.dgvReleases.AllowUserToResizeRows = False
+    Me.dgvReleases.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-    Me.dgvCertificate.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
-    Me.dgvCertificate.BackgroundColor = System.Drawing.SystemColors.Window
-    Me.dgvCertificate.BorderStyle = System.Windows.Forms.BorderStyle.None
-    Me.dgvCertificate.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-    Me.dgvCertificate.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Release, Me.Versie, Me.GeinstalleerdVia})
-    Me.dgvCertificate.GridColor = System.Drawing.SystemColors.ControlLight
-    Me.dgvCertificate.Location = New System.Drawing.Point(287, 32)
-    Me.dgvCertificate.MultiSelect = False
-    Me.dgvCertificate.Name = "dgvCertificate"
-    Me.dgvCertificate.ReadOnly = True
-    Me.dgvCertificate.RowHeadersVisible = False
-    Me.dgvCertificate.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-    Me.dgvCertificate.Size = New System.Drawing.Size(505, 369)
-    Me.dgvCertificate.StandardTab = True
-    Me.dgvCertificate.TabIndex = 3
+    Me.dgvReleases.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
+    Me.dgvReleases.BackgroundColor = System.Drawing.SystemColors.Window
+    Me.dgvReleases.BorderStyle = System.Windows.Forms.BorderStyle.None
+    Me.dgvReleases.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+    Me.dgvReleases.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Release, Me.Versie, Me.GeinstalleerdVia})
+    Me.dgvReleases.GridColor = System.Drawing.SystemColors.ControlLight
+    Me.dgvReleases.Location = New System.Drawing.Point(287, 32)
+    Me.dgvReleases.MultiSelect = False
+    Me.dgvReleases.Name = "dgvReleases"
+    Me.dgvReleases.ReadOnly = True
+    Me.dgvReleases.RowHeadersVisible = False
+    Me.dgvReleases.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+    Me.dgvReleases.Size = New System.Drawing.Size(505, 369)
+    Me.dgvReleases.StandardTab = True
+    Me.dgvReleases.TabIndex = 3
     '
     'Release
     '
@@ -258,7 +258,7 @@ Partial Class frmMain
     Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
     Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
     Me.ClientSize = New System.Drawing.Size(804, 581)
-    Me.Controls.Add(Me.dgvCertificate)
+    Me.Controls.Add(Me.dgvReleases)
     Me.Controls.Add(Me.staStatus)
     Me.Controls.Add(Me.lblDownloadOfflineInstallerIcon)
     Me.Controls.Add(Me.lblDownloadWebinstallerIcon)
@@ -278,7 +278,7 @@ Partial Class frmMain
     Me.Text = ".NET Framework versie detector"
     Me.staStatus.ResumeLayout(False)
     Me.staStatus.PerformLayout()
-    CType(Me.dgvCertificate, System.ComponentModel.ISupportInitialize).EndInit()
+    CType(Me.dgvReleases, System.ComponentModel.ISupportInitialize).EndInit()
     Me.ResumeLayout(False)
     Me.PerformLayout()
 
@@ -299,7 +299,7 @@ Partial Class frmMain
   Friend WithEvents Company As System.Windows.Forms.ToolStripStatusLabel
   Friend WithEvents URL As System.Windows.Forms.ToolStripStatusLabel
   Friend WithEvents Info As System.Windows.Forms.ToolStripStatusLabel
-  Friend WithEvents dgvCertificate As System.Windows.Forms.DataGridView
+  Friend WithEvents dgvReleases As System.Windows.Forms.DataGridView
   Friend WithEvents Release As DataGridViewTextBoxColumn
   Friend WithEvents Versie As DataGridViewTextBoxColumn
   Friend WithEvents GeinstalleerdVia As DataGridViewTextBoxColumn

@@ -59,53 +59,53 @@ Public Class frmMain
   Private Sub FillGrid()
     ' Batches the style change and row adds into one layout pass, which ResumeLayout performs at
     ' the end.
-    dgvCertificate.SuspendLayout()
+    dgvReleases.SuspendLayout()
 
     Dim Typeface As New Font("Tahoma", 8.25!, FontStyle.Bold)
-    dgvCertificate.ColumnHeadersDefaultCellStyle.Font = Typeface
+    dgvReleases.ColumnHeadersDefaultCellStyle.Font = Typeface
 
     ' Rows must stay in ascending release order, because FillGrid selects the last row as the
     ' newest known release. Values follow the column order Release, Versie, GeinstalleerdVia.
-    dgvCertificate.Rows.Add("378389", "4.5", "Handmatig of Windows Update")
-    dgvCertificate.Rows.Add("378675", "4.5.1", "Windows 8.1")
-    dgvCertificate.Rows.Add("378758", "4.5.1", "Windows 8, 7 SP1, of Vista SP2")
-    dgvCertificate.Rows.Add("379893", "4.5.2", "Handmatig of Windows Update")
+    dgvReleases.Rows.Add("378389", "4.5", "Handmatig of Windows Update")
+    dgvReleases.Rows.Add("378675", "4.5.1", "Windows 8.1")
+    dgvReleases.Rows.Add("378758", "4.5.1", "Windows 8, 7 SP1, of Vista SP2")
+    dgvReleases.Rows.Add("379893", "4.5.2", "Handmatig of Windows Update")
 
-    dgvCertificate.Rows.Add("393295", "4.6", "Windows 10")
-    dgvCertificate.Rows.Add("393297", "4.6", "Handmatig of Windows Update")
+    dgvReleases.Rows.Add("393295", "4.6", "Windows 10")
+    dgvReleases.Rows.Add("393297", "4.6", "Handmatig of Windows Update")
 
-    dgvCertificate.Rows.Add("394254", "4.6.1", "Windows 10 November Update")
-    dgvCertificate.Rows.Add("394271", "4.6.1", "Handmatig of Windows Update")
+    dgvReleases.Rows.Add("394254", "4.6.1", "Windows 10 November Update")
+    dgvReleases.Rows.Add("394271", "4.6.1", "Handmatig of Windows Update")
 
-    dgvCertificate.Rows.Add("394802", "4.6.2", "Windows 10 Anniversary Update")
-    dgvCertificate.Rows.Add("394806", "4.6.2", "Handmatig of Windows Update")
+    dgvReleases.Rows.Add("394802", "4.6.2", "Windows 10 Anniversary Update")
+    dgvReleases.Rows.Add("394806", "4.6.2", "Handmatig of Windows Update")
 
-    dgvCertificate.Rows.Add("460798", "4.7", "Windows 10 Creators Update")
-    dgvCertificate.Rows.Add("460805", "4.7", "Handmatig of Windows Update")
+    dgvReleases.Rows.Add("460798", "4.7", "Windows 10 Creators Update")
+    dgvReleases.Rows.Add("460805", "4.7", "Handmatig of Windows Update")
 
-    dgvCertificate.Rows.Add("461308", "4.7.1", "Windows 10 Fall Creators Update")
-    dgvCertificate.Rows.Add("461310", "4.7.1", "Handmatig of Windows Update")
+    dgvReleases.Rows.Add("461308", "4.7.1", "Windows 10 Fall Creators Update")
+    dgvReleases.Rows.Add("461310", "4.7.1", "Handmatig of Windows Update")
 
-    dgvCertificate.Rows.Add("461808", "4.7.2", "Windows 10 April 2018 Update")
-    dgvCertificate.Rows.Add("461814", "4.7.2", "Alle andere Windows versies, inclusief Windows 10 Oktober 2018 Update")
+    dgvReleases.Rows.Add("461808", "4.7.2", "Windows 10 April 2018 Update")
+    dgvReleases.Rows.Add("461814", "4.7.2", "Alle andere Windows versies, inclusief Windows 10 Oktober 2018 Update")
 
-    dgvCertificate.Rows.Add("528040", "4.8", "Windows 10 Mei 2019 Update")
-    dgvCertificate.Rows.Add("528049", "4.8", "Alle andere Windows versies")
+    dgvReleases.Rows.Add("528040", "4.8", "Windows 10 Mei 2019 Update")
+    dgvReleases.Rows.Add("528049", "4.8", "Alle andere Windows versies")
 
-    dgvCertificate.Rows.Add("528372", "4.8", "Windows 10 Mei 2020 en Windows 10 Oktober 2020 en Windows 10 Mei 2021 en Windows 10 november 2021 en Windows 10 1022 Update")
-    dgvCertificate.Rows.Add("528449", "4.8", "Windows 11 en Windows Server 2022")
+    dgvReleases.Rows.Add("528372", "4.8", "Windows 10 Mei 2020 en Windows 10 Oktober 2020 en Windows 10 Mei 2021 en Windows 10 november 2021 en Windows 10 1022 Update")
+    dgvReleases.Rows.Add("528449", "4.8", "Windows 11 en Windows Server 2022")
 
-    dgvCertificate.Rows.Add("533320", "4.8.1", "Windows 11 2022 en Windows 11 2023 Update")
-    dgvCertificate.Rows.Add("533325", "4.8.1", "Alle andere Windows versies")
+    dgvReleases.Rows.Add("533320", "4.8.1", "Windows 11 2022 en Windows 11 2023 Update")
+    dgvReleases.Rows.Add("533325", "4.8.1", "Alle andere Windows versies")
 
     ' Since AllowUserToAddRows is False, the last row is a data row and not the blank new-row.
     ' This highlights the newest known release, not the installed one. An empty grid would make
     ' the index -1 and throw.
-    dgvCertificate.Rows(dgvCertificate.Rows.Count - 1).Selected = True
+    dgvReleases.Rows(dgvReleases.Rows.Count - 1).Selected = True
 
     ' Scrolls so the selected last row is visible in the grid.
-    dgvCertificate.FirstDisplayedScrollingRowIndex = dgvCertificate.Rows.Count - 1
-    dgvCertificate.ResumeLayout()
+    dgvReleases.FirstDisplayedScrollingRowIndex = dgvReleases.Rows.Count - 1
+    dgvReleases.ResumeLayout()
   End Sub ' FillGrid
 
 

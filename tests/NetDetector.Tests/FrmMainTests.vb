@@ -35,7 +35,7 @@ Public Class FrmMainTests
   <Fact>
   Public Sub ListsTheKnownReleasesWithTheNewestSelected()
     Using form As frmMain = ShowForm()
-      Dim grid As DataGridView = form.dgvCertificate
+      Dim grid As DataGridView = form.dgvReleases
       Assert.Equal(22, grid.Rows.Count)
       Assert.Equal("378389", grid.Rows(0).Cells("Release").Value)
       Assert.Equal("Windows 8.1", grid.Rows(1).Cells("GeinstalleerdVia").Value)
