@@ -11,20 +11,15 @@ Public Class frmMain
   ''' are not repeated.
   ''' </summary>
   Private Sub frmMain_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-    Dim retstring As String() = GetNetReleaseFromRegistry()
-    Dim strOut As String
     ' Only the description is shown; the release number in index 0 is not used here.
-    strOut = retstring(1)
-    lblNetVersionValue.Text = strOut
+    lblNetVersionValue.Text = GetNetReleaseFromRegistry()(1)
 
     FillGrid()
   End Sub ' frmMain_Shown
 
   Private Sub lblDownloadOffline_Click(sender As Object, e As EventArgs) Handles lblDownloadOfflineInstallerLink.Click
-    Dim sInfoFileLocation As String
-    sInfoFileLocation = "https://go.microsoft.com/fwlink/?linkid=2203305"
     ' On .NET Framework, Process.Start with a URL opens it in the default browser.
-    System.Diagnostics.Process.Start(sInfoFileLocation)
+    System.Diagnostics.Process.Start("https://go.microsoft.com/fwlink/?linkid=2203305")
   End Sub ' lblDownloadOffline_Click
 
   Private Sub lblDownloadOffline_MouseEnter(sender As Object, e As EventArgs) Handles lblDownloadOfflineInstallerLink.MouseEnter
@@ -38,9 +33,7 @@ Public Class frmMain
   End Sub ' lblDownloadOffline_MouseLeave
 
   Private Sub lblDownloadWeb_Click(sender As Object, e As EventArgs) Handles lblDownloadWebinstallerLink.Click
-    Dim sInfoFileLocation As String
-    sInfoFileLocation = "https://go.microsoft.com/fwlink/?LinkId=2203304"
-    System.Diagnostics.Process.Start(sInfoFileLocation)
+    System.Diagnostics.Process.Start("https://go.microsoft.com/fwlink/?LinkId=2203304")
   End Sub ' lblDownloadWeb_Click
 
   Private Sub lblDownloadWeb_MouseEnter(sender As Object, e As EventArgs) Handles lblDownloadWebinstallerLink.MouseEnter
@@ -61,8 +54,7 @@ Public Class frmMain
     ' the end.
     dgvReleases.SuspendLayout()
 
-    Dim Typeface As New Font("Tahoma", 8.25!, FontStyle.Bold)
-    dgvReleases.ColumnHeadersDefaultCellStyle.Font = Typeface
+    dgvReleases.ColumnHeadersDefaultCellStyle.Font = New Font("Tahoma", 8.25!, FontStyle.Bold)
 
     ' Rows must stay in ascending release order, because FillGrid selects the last row as the
     ' newest known release. Values follow the column order Release, Versie, GeinstalleerdVia.
