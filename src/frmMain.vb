@@ -117,7 +117,7 @@ Public Class frmMain
     Using ndpKey As RegistryKey = RegistryKey.OpenBaseKey(RegistryHive.LocalMachine, RegistryView.Registry32).OpenSubKey(subkey)
       ' If the key or the Release value is missing, netRelease stays 0 and the Select falls
       ' through to Case Else.
-      If ndpKey IsNot Nothing AndAlso Nothing IsNot ndpKey.GetValue("Release") Then
+      If ndpKey IsNot Nothing AndAlso ndpKey.GetValue("Release") IsNot Nothing Then
         ' A Release value that cannot be converted to Integer throws here.
         netRelease = CInt(ndpKey.GetValue("Release"))
       End If
